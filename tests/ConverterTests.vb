@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports Calculator.My
-Imports Xunit
-
 Public Class ConverterTests
     Inherits FormTest
 

@@ -1,7 +1,3 @@
-Imports System.Windows.Forms
-Imports Calculator.My
-Imports Xunit
-
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
 ''' <summary>

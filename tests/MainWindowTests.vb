@@ -1,6 +1,3 @@
-Imports Calculator.My
-Imports Xunit
-
 Public Class MainWindowTests
     Inherits FormTest
 

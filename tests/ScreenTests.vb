@@ -1,8 +1,3 @@
-Imports System.IO
-Imports System.Windows.Forms
-Imports Calculator.My
-Imports Xunit
-
 Public Class ScreenTests
     Inherits FormTest
 
