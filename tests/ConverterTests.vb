@@ -16,16 +16,6 @@ Public Class ConverterTests
     End Function
 
     <Theory>
-    <InlineData("cmd_length", "2", "kilometer", "feet", "6561.67979 feet")>
-    <InlineData("cmd_temperature", "100", "Celsius", "Fahrenheit", "212 degrees Fahrenheit")>
-    <InlineData("cmd_weight", "2", "kilogram", "ounce", "70.547936 ounces")>
-    <InlineData("cmd_area", "4", "square feet", "square meter", "0.37161216 of a square meter")>
-    <InlineData("cmd_volume", "2", "liquid gallon", "liter", "7.57082360349466 liters")>
-    Public Sub Converts(button As String, amount As String, fromUnit As String, toUnit As String, result As String)
-        Assert.Equal(result, Convert(Open(button), amount, fromUnit, toUnit))
-    End Sub
-
-    <Theory>
     <InlineData("cmd_length", "feet")>
     <InlineData("cmd_temperature", "Kelvin")>
     <InlineData("cmd_weight", "gram")>
@@ -62,6 +52,11 @@ Public Class ConverterTests
     End Sub
 
     <Theory>
+    <InlineData("cmd_length", "2", "kilometer", "feet", "6561.67979 feet")>
+    <InlineData("cmd_temperature", "100", "Celsius", "Fahrenheit", "212 degrees Fahrenheit")>
+    <InlineData("cmd_weight", "2", "kilogram", "ounce", "70.547936 ounces")>
+    <InlineData("cmd_area", "4", "square feet", "square meter", "0.37161216 of a square meter")>
+    <InlineData("cmd_volume", "2", "liquid gallon", "liter", "7.57082360349466 liters")>
     <InlineData("cmd_length", "1", "meter", "meter", "1 meter")>
     <InlineData("cmd_length", "0", "meter", "meter", "0 meters")>
     <InlineData("cmd_length", "0.5", "meter", "meter", "0.5 of a meter")>
@@ -85,7 +80,7 @@ Public Class ConverterTests
     <InlineData("cmd_volume", "1", "cubic meter", "liter", "1000 liters")>
     <InlineData("cmd_volume", "500", "cubic decimeter", "kiloliter", "0.5 of a kiloliter")>
     <InlineData("cmd_volume", "1", "cubic feet", "cubic feet", "1 cubic feet")>
-    Public Sub UnitsAndWording(button As String, amount As String, fromUnit As String, toUnit As String, result As String)
+    Public Sub Converts(button As String, amount As String, fromUnit As String, toUnit As String, result As String)
         Assert.Equal(result, Convert(Open(button), amount, fromUnit, toUnit))
     End Sub
 

@@ -88,35 +88,24 @@ Public Class MainWindowTests
         Assert.Equal(result, Display)
     End Sub
 
-    <Fact>
-    Public Sub SineFromDegreesToRadians()
-        main.opt_t_rad.Checked = True
-        Keys("30")
-        Click(main, "func_sin")
-        Assert.Equal("0.5", Display)
-    End Sub
-
     <Theory>
-    <InlineData("func_sin", "0", "0")>
-    <InlineData("func_cos", "0", "1")>
-    <InlineData("func_tan", "0", "0")>
-    <InlineData("func_asin", "1", "1.5707963267949")>
-    <InlineData("func_acos", "1", "0")>
-    <InlineData("func_atan", "1", "0.785398163397448")>
-    Public Sub TrigKeysInRadians(key As String, typed As String, result As String)
-        main.opt_f_rad.Checked = True
-        main.opt_t_rad.Checked = True
+    <InlineData("func_sin", "30", False, True, "0.5")>
+    <InlineData("func_sin", "0", True, True, "0")>
+    <InlineData("func_cos", "0", True, True, "1")>
+    <InlineData("func_tan", "0", True, True, "0")>
+    <InlineData("func_asin", "1", True, True, "1.5707963267949")>
+    <InlineData("func_acos", "1", True, True, "0")>
+    <InlineData("func_atan", "1", True, True, "0.785398163397448")>
+    <InlineData("func_asin", "1", True, False, "90")>
+    <InlineData("func_sin", "30", False, False, "28.6478897565412")>
+    Public Sub TrigKeys(key As String, typed As String, fromRad As Boolean, toRad As Boolean, result As String)
+        main.opt_f_rad.Checked = fromRad
+        main.opt_f_deg.Checked = Not fromRad
+        main.opt_t_rad.Checked = toRad
+        main.opt_t_deg.Checked = Not toRad
         Keys(typed)
         Click(main, key)
         Assert.Equal(result, Display)
-    End Sub
-
-    <Fact>
-    Public Sub ToDegreesScalesTheResult()
-        main.opt_f_rad.Checked = True
-        Keys("1")
-        Click(main, "func_asin")
-        Assert.Equal("90", Display)
     End Sub
 
     <Theory>

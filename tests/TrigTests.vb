@@ -17,17 +17,8 @@ Public Class TrigTests
         Return String.Join(" ", From box In {"a", "b", "hypo", "a_ang", "b_ang"} Select Find(Of TextBox)(trig, "txt_" & box).Text)
     End Function
 
-    <Fact>
-    Public Sub SolvesFromSideAndHypotenuse()
-        Tick("a", "3")
-        Tick("hypo", "5")
-        Find(Of ComboBox)(trig, "func_fixed").SelectedItem = "2"
-        Click(trig, "cmd_submit")
-        Assert.Equal("3 4 5 36.87 53.13", Boxes())
-        Assert.False(Find(Of TextBox)(trig, "txt_a").Enabled)
-    End Sub
-
     <Theory>
+    <InlineData("a", "3", "hypo", "5")>
     <InlineData("a", "3", "b", "4")>
     <InlineData("b", "4", "hypo", "5")>
     <InlineData("a", "3", "a_ang", "36.86989765")>
@@ -42,6 +33,7 @@ Public Class TrigTests
         Find(Of ComboBox)(trig, "func_fixed").SelectedItem = "2"
         Click(trig, "cmd_submit")
         Assert.Equal("3 4 5 36.87 53.13", Boxes())
+        Assert.False(Find(Of TextBox)(trig, "txt_" & first).Enabled)
     End Sub
 
     <Fact>
