@@ -22,15 +22,15 @@ Public Class area
     End Sub
 
     ''' <summary>
-    ''' Both unit lists must have a choice and the text must pass IsNumeric before it is assigned to
-    ''' a Double; otherwise the label shows "Invalid Request."
+    ''' Both unit lists must have a choice and the text must pass IsNumeric, and not be negative,
+    ''' before it is assigned to a Double; otherwise the label shows "Invalid Request."
     ''' </summary>
     Private Sub cmd_submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_submit.Click
         If lst_1.Text = "" Then
             invalid()
         ElseIf lst_2.Text = "" Then
             invalid()
-        ElseIf IsNumeric(txt_num.Text) = True Then
+        ElseIf IsNumeric(txt_num.Text) = True AndAlso txt_num.Text >= 0 Then
             answer = 0
             answer2 = 0
             num = 0

@@ -2,10 +2,10 @@ Public Class frm_expo_root
     Dim input As Integer
     Dim input2 As String
     Public ee As Boolean 'converts to exponential notaion for frm_select
-    Public expo As Integer 'stores the exponent
+    Public expo As Double 'stores the exponent
 
     Private Sub OK_Button_Click(sender As System.Object, e As System.EventArgs) Handles OK_Button.Click
-        ' The label text is converted to Integer here.
+        ' The label text is converted to Double here, so a long exponent does not overflow.
         expo = lbl_expo.Text
         ' The flag is only copied across when True, so a True already set on frm_select is never
         ' cleared here.

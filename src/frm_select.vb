@@ -515,14 +515,14 @@ Public Class frm_select
     End Sub
 
     ''' <summary>
-    ''' Removes the last character. Putting 0 back when nothing is left keeps the display non-empty
-    ''' for the next press.
+    ''' Removes the last character. Putting 0 back when nothing is left, or no number (a lone minus
+    ''' sign, or part of NaN or Infinity), keeps the display a number for the next press.
     ''' </summary>
     Private Sub func_back_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_back.Click
         backspace = Len(lbl_current.Text)
         lbl_current.Text = lbl_current.Text.Remove(backspace - 1, 1)
         backspace = Len(lbl_current.Text)
-        If backspace = 0 Then
+        If backspace = 0 Or Not IsNumeric(lbl_current.Text) Then
             lbl_current.Text = 0
         End If
     End Sub

@@ -156,13 +156,18 @@ Public Class frm_trig
 
 
     ''' <summary>
-    ''' Needs exactly two ticked values. The boxes are read through implicit Double conversion, so
-    ''' empty or non-numeric text throws and leaves the ticks and count as they were.
+    ''' Needs exactly two ticked values, each a number. Otherwise nothing is changed, and the ticks
+    ''' and count stay as they were.
     ''' </summary>
     Private Sub cmd_submit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmd_submit.Click
         ' check if the value checksum is below 2
         If checksum < 2 Then
             'do nothing
+            Exit Sub
+        ElseIf (chk_a.Checked And Not IsNumeric(txt_a.Text)) Or (chk_b.Checked And Not IsNumeric(txt_b.Text)) Or
+            (chk_hypo.Checked And Not IsNumeric(txt_hypo.Text)) Or (chk_a_ang.Checked And Not IsNumeric(txt_a_ang.Text)) Or
+            (chk_b_ang.Checked And Not IsNumeric(txt_b_ang.Text)) Then
+            ' a ticked box is empty or not a number, so do nothing before any box is rewritten
             Exit Sub
         Else
             ' check if the entered angles should be converted from radians to degrees

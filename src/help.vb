@@ -3,9 +3,8 @@ Public Class help
     Dim helptext As String
 
     Private Sub Form1_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
-        ' The path is relative to the current working directory. If the file is missing,
-        ' ReadAllText throws.
-        directory = My.Computer.FileSystem.CurrentDirectory & "\helpfile.txt"
+        ' The file is read from the program's own folder, whatever the working directory is.
+        directory = My.Application.Info.DirectoryPath & "\helpfile.txt"
         helptext = My.Computer.FileSystem.ReadAllText(directory)
         helpoutput.Text = helptext
     End Sub

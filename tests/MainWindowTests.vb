@@ -53,6 +53,9 @@ Public Class MainWindowTests
         Assert.Equal("0", Display)
         Click(main, "func_neg")
         Assert.Equal("0", Display)
+        Keys("5")
+        Click(main, "func_neg", "func_back")
+        Assert.Equal("0", Display)
     End Sub
 
     <Theory>
@@ -112,11 +115,13 @@ Public Class MainWindowTests
     <InlineData("2", "func_expo", "3", "8")>
     <InlineData("27", "func_root", "3", "3")>
     <InlineData("2", "func_ee", "3", "2000")>
+    <InlineData("1", "func_expo", "10000000000", "1")>
     Public Sub ExponentDialog(typed As String, key As String, exponent As String, result As String)
         Keys(typed)
         Click(main, key)
         Dim dialog = Opened("frm_expo_root")
-        Click(dialog, "num_" & exponent, "OK_Button")
+        Click(dialog, (From digit In exponent Select "num_" & digit).ToArray())
+        Click(dialog, "OK_Button")
         Assert.Equal(result, Display)
         Assert.True(dialog.IsDisposed)
     End Sub

@@ -25,9 +25,15 @@ Public Class ScreenTests
 
     <Fact>
     Public Sub HelpShowsTheHelpFile()
-        Click(main, "cmd_help")
-        Dim text = Find(Of RichTextBox)(Opened("help"), "helpoutput").Text
-        Assert.Equal(File.ReadAllText("helpfile.txt"), text)
+        Dim expected = File.ReadAllText("helpfile.txt")
+        Dim folder = Directory.GetCurrentDirectory()
+        Directory.SetCurrentDirectory(Path.GetTempPath())
+        Try
+            Click(main, "cmd_help")
+        Finally
+            Directory.SetCurrentDirectory(folder)
+        End Try
+        Assert.Equal(expected, Find(Of RichTextBox)(Opened("help"), "helpoutput").Text)
     End Sub
 End Class
 

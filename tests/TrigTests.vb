@@ -40,9 +40,11 @@ Public Class TrigTests
     Public Sub RadiansInAndOut()
         Find(Of RadioButton)(trig, "opt_f_rad").Checked = True
         Find(Of RadioButton)(trig, "opt_rad").Checked = True
-        Tick("hypo", "2")
+        Tick("hypo")
         Tick("a_ang", (Math.PI / 6).ToString())
         Find(Of ComboBox)(trig, "func_fixed").SelectedItem = "4"
+        Click(trig, "cmd_submit")
+        Find(Of TextBox)(trig, "txt_hypo").Text = "2"
         Click(trig, "cmd_submit")
         Assert.Equal("1 1.7321 2 0.5236 1.0472", Boxes())
     End Sub
