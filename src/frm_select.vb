@@ -527,7 +527,7 @@ Public Class frm_select
         End If
     End Sub
 
-    Private Sub func_root_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_sroot.Click
+    Private Sub func_sroot_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_sroot.Click
         If reset = True Then
             resetsystem()
         End If
@@ -714,7 +714,7 @@ Public Class frm_select
     ''' <summary>
     ''' Disabling func_neg on frm_expo_root makes setexpo take a root rather than a power.
     ''' </summary>
-    Private Sub root_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_root.Click
+    Private Sub func_root_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_root.Click
         If reset = True Then
             resetsystem()
         End If
