@@ -2,7 +2,7 @@ Public Class help
     Dim directory As String
     Dim helptext As String
 
-    Private Sub Form1_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
+    Private Sub help_Shown(sender As Object, e As System.EventArgs) Handles Me.Shown
         ' The file is read from the program's own folder, whatever the working directory is.
         directory = My.Application.Info.DirectoryPath & "\helpfile.txt"
         helptext = My.Computer.FileSystem.ReadAllText(directory)
