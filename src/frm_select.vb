@@ -546,10 +546,10 @@ Public Class frm_select
         ' the result is multiplied by 180/π. The other five trigonometry handlers follow the same
         ' pattern.
         If opt_f_deg.Checked = True Then
-            lbl_current.Text = lbl_current.Text * 0.017453292519943295
+            lbl_current.Text = lbl_current.Text * (Math.PI / 180)
         End If
         If opt_t_deg.Checked = True Then
-            lbl_current.Text = Math.Atan(lbl_current.Text) * 57.29577951308232
+            lbl_current.Text = Math.Atan(lbl_current.Text) * (180 / Math.PI)
         Else
             lbl_current.Text = Math.Atan(lbl_current.Text)
         End If
@@ -559,10 +559,10 @@ Public Class frm_select
     Private Sub func_tan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_tan.Click
         setundo()
         If opt_f_deg.Checked = True Then
-            lbl_current.Text = lbl_current.Text * 0.017453292519943295
+            lbl_current.Text = lbl_current.Text * (Math.PI / 180)
         End If
         If opt_t_deg.Checked = True Then
-            lbl_current.Text = Math.Tan(lbl_current.Text) * 57.29577951308232
+            lbl_current.Text = Math.Tan(lbl_current.Text) * (180 / Math.PI)
         Else
             lbl_current.Text = Math.Tan(lbl_current.Text)
         End If
@@ -572,10 +572,10 @@ Public Class frm_select
     Private Sub func_cos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_cos.Click
         setundo()
         If opt_f_deg.Checked = True Then
-            lbl_current.Text = lbl_current.Text * 0.017453292519943295
+            lbl_current.Text = lbl_current.Text * (Math.PI / 180)
         End If
         If opt_t_deg.Checked = True Then
-            lbl_current.Text = Math.Cos(lbl_current.Text) * 57.29577951308232
+            lbl_current.Text = Math.Cos(lbl_current.Text) * (180 / Math.PI)
         Else
             lbl_current.Text = Math.Cos(lbl_current.Text)
         End If
@@ -585,10 +585,10 @@ Public Class frm_select
     Private Sub func_sin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_sin.Click
         setundo()
         If opt_f_deg.Checked = True Then
-            lbl_current.Text = lbl_current.Text * 0.017453292519943295
+            lbl_current.Text = lbl_current.Text * (Math.PI / 180)
         End If
         If opt_t_deg.Checked = True Then
-            lbl_current.Text = Math.Sin(lbl_current.Text) * 57.29577951308232
+            lbl_current.Text = Math.Sin(lbl_current.Text) * (180 / Math.PI)
         Else
             lbl_current.Text = Math.Sin(lbl_current.Text)
         End If
@@ -598,10 +598,10 @@ Public Class frm_select
     Private Sub func_asin_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_asin.Click
         setundo()
         If opt_f_deg.Checked = True Then
-            lbl_current.Text = lbl_current.Text * 0.017453292519943295
+            lbl_current.Text = lbl_current.Text * (Math.PI / 180)
         End If
         If opt_t_deg.Checked = True Then
-            lbl_current.Text = Math.Asin(lbl_current.Text) * 57.29577951308232
+            lbl_current.Text = Math.Asin(lbl_current.Text) * (180 / Math.PI)
         Else
             lbl_current.Text = Math.Asin(lbl_current.Text)
         End If
@@ -611,10 +611,10 @@ Public Class frm_select
     Private Sub func_acos_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles func_acos.Click
         setundo()
         If opt_f_deg.Checked = True Then
-            lbl_current.Text = lbl_current.Text * 0.017453292519943295
+            lbl_current.Text = lbl_current.Text * (Math.PI / 180)
         End If
         If opt_t_deg.Checked = True Then
-            lbl_current.Text = Math.Acos(lbl_current.Text) * 57.29577951308232
+            lbl_current.Text = Math.Acos(lbl_current.Text) * (180 / Math.PI)
         Else
             lbl_current.Text = Math.Acos(lbl_current.Text)
         End If
