@@ -103,7 +103,6 @@ Public Class frm_trig
                 'if it is uncheck the option
                 chk_b.Checked = False
             Else
-                checksum = checksum
                 'unlock the value so you can calculate it
                 txt_b.Enabled = True
             End If
